@@ -1,7 +1,3 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' One test a job, through the form as the program shows it. Needs a display (xvfb-run) and
 ''' Error.gif in the working directory, both as the README starts the program.
