@@ -45,7 +45,7 @@ Public Class frmHouseCalculator
             ' The relative path is resolved against the working directory, so the image must sit
             ' beside the running program.
             lblMessage.Image = Image.FromFile("Error.gif")
-            tcMain.SelectTab(0)
+            BeginInvoke(New Action(Of Integer)(AddressOf tcMain.SelectTab), 0)
         End Try
     End Sub
 
@@ -56,7 +56,7 @@ Public Class frmHouseCalculator
         Catch ex As Exception
             lblMessage.Text = ex.Message
             lblMessage.Image = Image.FromFile("Error.gif")
-            tcMain.SelectTab(0)
+            BeginInvoke(New Action(Of Integer)(AddressOf tcMain.SelectTab), 0)
         End Try
     End Sub
 

@@ -122,14 +122,18 @@ Public Class FormJobTests
         Using frm As frmHouseCalculator = showForm()
             frm.txtHousePrice.Text = "abc"
             frm.tcMain.SelectedIndex = 1
+            Application.DoEvents()
             Assert.Contains("abc", frm.lblMessage.Text)
             Assert.NotNull(frm.lblMessage.Image)
             Assert.Equal(0, frm.tcMain.SelectedIndex)
+            Assert.True(frm.tpEnterYourData.Visible)
 
             frm.txtHousePrice.Text = "90000"
             frm.tcMain.SelectedIndex = 2
+            Application.DoEvents()
             Assert.StartsWith("ERROR 002", frm.lblMessage.Text)
             Assert.Equal(0, frm.tcMain.SelectedIndex)
+            Assert.True(frm.tpEnterYourData.Visible)
         End Using
     End Sub
 
