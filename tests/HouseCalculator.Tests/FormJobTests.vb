@@ -53,6 +53,11 @@ Public Class FormJobTests
         Using frm As frmHouseCalculator = showForm()
             frm.cboRate.SelectedIndex = 4
             Assert.Equal("0.625", frm.txtLoanPoints.Text)
+
+            ' Points fall as the 30-year rate rises: 6.63 takes 0, 6.75 a negative figure.
+            frm.cboRate.SelectedIndex = 7
+            Assert.Equal("6.75", frm.cboRate.Text)
+            Assert.Equal("-0.625", frm.txtLoanPoints.Text)
         End Using
     End Sub
 
