@@ -42,6 +42,7 @@ Public Class frmHouseCalculator
             displayAnalysisAndResults()
         Catch ex As Exception
             lblMessage.Text = ex.Message
+            If lblMessage.Image IsNot Nothing Then lblMessage.Image.Dispose()
             ' The relative path is resolved against the working directory, so the image must sit
             ' beside the running program.
             lblMessage.Image = Image.FromFile("Error.gif")
@@ -55,6 +56,7 @@ Public Class frmHouseCalculator
             displayCostEstimates()
         Catch ex As Exception
             lblMessage.Text = ex.Message
+            If lblMessage.Image IsNot Nothing Then lblMessage.Image.Dispose()
             lblMessage.Image = Image.FromFile("Error.gif")
             BeginInvoke(New Action(Of Integer)(AddressOf tcMain.SelectTab), 0)
         End Try
@@ -192,6 +194,7 @@ Public Class frmHouseCalculator
 
         'clear label text and image in the statusbar
         lblMessage.Text = Nothing
+        If lblMessage.Image IsNot Nothing Then lblMessage.Image.Dispose()
         lblMessage.Image = Nothing
     End Sub
 
