@@ -45,7 +45,7 @@ Public Class clsCosts
 
     ' Functions to calculate the costs
     Private Sub calcLoanOriginationFee()
-        Const dblPOINT_APPRAISAL As Object = 0.01
+        Const dblPOINT_APPRAISAL As Double = 0.01
         ' One percent of the loan, e.g. 161600 gives 1616.
         mdblLoanOriginationFee = mdblLoanAmount * dblPOINT_APPRAISAL
     End Sub

@@ -7,7 +7,7 @@ Public Class clsLoan
     Private mintDownPayment As Integer = 0
     Private mdblLoanPoints As Double = 0.0
     Private mdblInterestRate As Double = 0.0
-    Private mintLoanYears As Double = 0.0
+    Private mintLoanYears As Integer = 0
 
     Private mdblLoanAmount As Double = 0.0
     Private mdblFundingFee As Double = 0.0
@@ -92,11 +92,11 @@ Public Class clsLoan
     End Sub
 
     Private Sub calcMortgageInsurance()
-        Const dblMORTGAGE_INSURANCE_RATE As Object = 0.005
+        Const dblMORTGAGE_INSURANCE_RATE As Double = 0.005
         mdblMortgageInsurance = 0
 
         'this only applies if downpayment is under 20%
-        If (CDbl(mintDownPayment) / CDbl(mintHousePrice)) < 0.2 Then
+        If (mintDownPayment / mintHousePrice) < 0.2 Then
             mdblMortgageInsurance = mdblLoanAmount * dblMORTGAGE_INSURANCE_RATE / 12
         End If
 

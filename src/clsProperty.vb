@@ -10,7 +10,7 @@ Public Class clsProperty
 
     Function calcPropertyTaxes() As Double
 
-        Const dblPROPERTY_TAX_RATE As Object = 0.0118
+        Const dblPROPERTY_TAX_RATE As Double = 0.0118
         ' Yearly tax spread over 12 months, e.g. 200000 * 0.0118 / 12 = 196.67.
         calcPropertyTaxes = mintHousePrice * dblPROPERTY_TAX_RATE / 12
 
@@ -18,7 +18,7 @@ Public Class clsProperty
 
     Function calcHomeInsurance() As Double
 
-        Const dblHOME_INSURANCE_RATE As Object = 0.0034
+        Const dblHOME_INSURANCE_RATE As Double = 0.0034
         calcHomeInsurance = mintHousePrice * dblHOME_INSURANCE_RATE / 12
 
     End Function
