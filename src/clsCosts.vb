@@ -45,9 +45,9 @@ Public Class clsCosts
 
     ' Functions to calculate the costs
     Private Sub calcLoanOriginationFee()
-        Const dblPOINT_APPRAISAL As Double = 0.01
+        Const dblLOAN_ORIGINATION_RATE As Double = 0.01
         ' One percent of the loan, e.g. 161600 gives 1616.
-        mdblLoanOriginationFee = mdblLoanAmount * dblPOINT_APPRAISAL
+        mdblLoanOriginationFee = mdblLoanAmount * dblLOAN_ORIGINATION_RATE
     End Sub
 
     Private Sub calcPrepaidInterest()
