@@ -207,7 +207,7 @@ Public Class frmHouseCalculator
         '---Calculate and display values
 
         'Calculate and display house appreciation
-        Dim indHouseAppreciation As Object = mintHousePrice * mdblAppreciationRate / 100 / 12
+        Dim dblHouseAppreciation As Double = mintHousePrice * mdblAppreciationRate / 100 / 12
         'Calculate and display tax savings
         Dim dblTaxSavings As Double = (-oLoan.calcInterest + oProperty.calcPropertyTaxes * 12 - 10000) _
                             * (mdblFederalTaxRate + mdblStateTaxRate) / 100 / 12
@@ -217,7 +217,7 @@ Public Class frmHouseCalculator
                 oLoan.PaymentAndInterest + oLoan.calcInterest / 12
 
         'Display and calculate House Appreciation
-        lblHouseAppreciation.Text = FormatCurrency(indHouseAppreciation)
+        lblHouseAppreciation.Text = FormatCurrency(dblHouseAppreciation)
 
         'tax savings
         lblTaxSavings.Text = FormatCurrency(dblTaxSavings)
@@ -229,7 +229,7 @@ Public Class frmHouseCalculator
         lblEquityAppreciation.Text = FormatCurrency(dblEquityAppreciation)
 
         'total benefits
-        Dim dblTotalBenefits As Double = indHouseAppreciation + dblTaxSavings + _
+        Dim dblTotalBenefits As Double = dblHouseAppreciation + dblTaxSavings + _
                             dblEquityAppreciation + mintRentCost
         ' Rent counts as a benefit because owning removes that expense.
         lblTotalBenefits.Text = FormatCurrency(dblTotalBenefits)
